@@ -15,7 +15,7 @@ Partial Public Class Form1
     Friend WithEvents SteuerorgToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SteuernachrichtenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ToolTip1.SetToolTip(PictureBox1, "http://rechner.steuerportal.example")
         ToolTip1.SetToolTip(PictureBox2, "http://softwarehaus.example")
