@@ -52,8 +52,9 @@ Partial Public Class Form1
         label_dm1.Text = waehr
         label_dm2.Text = waehr
 
-        ' Empty fields are set to "0" so CDbl gets a number and the form shows the zero used.
-        If e_zve.Text = "" Then
+        ' Empty or non-numeric fields are set to "0" so CDbl gets a number and the form shows the
+        ' zero used.
+        If Not IsNumeric(e_zve.Text) Then
             e_zve.Text = "0"
         End If
         zve = CDbl(e_zve.Text)
@@ -61,14 +62,14 @@ Partial Public Class Form1
         If Not IsNumeric(zve) Then
             zve = 0
         End If
-        If e_prog_zve.Text = "" Then
+        If Not IsNumeric(e_prog_zve.Text) Then
             e_prog_zve.Text = "0"
         End If
         prog_zve = CDbl(e_prog_zve.Text)
         If Not IsNumeric(prog_zve) Then
             prog_zve = 0
         End If
-        If e_aoE.Text = "" Then
+        If Not IsNumeric(e_aoE.Text) Then
             e_aoE.Text = 0
         End If
         aoE = CDbl(e_aoE.Text)
@@ -373,7 +374,7 @@ Partial Public Class Form1
                     k6 = Math.Floor(Math.Max(zve_RR - Kinderfreibetrag * kiwahl, 0) * ss_g_k) + (Math.Floor((Math.Max(zve_RR - Kinderfreibetrag * kiwahl, 0) + aoE / a) * ss_g) - Math.Floor(Math.Max(zve_RR - Kinderfreibetrag * kiwahl, 0) * ss_g_k)) * a * m
 
                     If RadioButton2.Checked And j > 5 Then
-                        If (Math.Floor((Math.Max(zve_RR - Kinderfreibetrag * kiwahl, 0) + aoE) * ss_g) - Math.Floor(Math.Max(zve_RR - Kinderfreibetrag * kiwahl, 0) * ss_g_p)) * 0.56 < aoE * yzahl(j) / 10000 Then
+                        If (Math.Floor((Math.Max(zve_RR - Kinderfreibetrag * kiwahl, 0) + aoE) * ss_g) - Math.Floor(Math.Max(zve_RR - Kinderfreibetrag * kiwahl, 0) * ss_g_k)) * 0.56 < aoE * yzahl(j) / 10000 Then
                             ' Dann wenden wir uns fuer den Barunterhalt dem h.oeheren Anteil zu
 
                             k6 = Math.Floor(Math.Max(zve_RR - Kinderfreibetrag * kiwahl, 0) * ss_g_k) + Math.Floor(aoE * yzahl(j) / 10000)
@@ -391,7 +392,7 @@ Partial Public Class Form1
                     k7 = Math.Floor(Math.Max(zve_RR - 2 * Kinderfreibetrag, 0) * ss_s_k) + (Math.Floor((Math.Max(zve_RR - 2 * Kinderfreibetrag, 0) + aoE / a) * ss_s) - Math.Floor(Math.Max(zve_RR - 2 * Kinderfreibetrag, 0) * ss_s_k)) * a * m
 
                     If RadioButton2.Checked And j > 5 Then
-                        If (Math.Floor((Math.Max(zve_RR - 2 * Kinderfreibetrag, 0) + aoE) * ss_s) - Math.Floor(Math.Max(zve_RR - 2 * Kinderfreibetrag, 0) * ss_s_p)) * 0.56 < aoE * yzahl(j) / 10000 Then
+                        If (Math.Floor((Math.Max(zve_RR - 2 * Kinderfreibetrag, 0) + aoE) * ss_s) - Math.Floor(Math.Max(zve_RR - 2 * Kinderfreibetrag, 0) * ss_s_k)) * 0.56 < aoE * yzahl(j) / 10000 Then
                             ' Dann wenden wir uns fuer den Barunterhalt dem h.oeheren Anteil zu
                             k7 = Math.Floor(Math.Max(zve_RR - 2 * Kinderfreibetrag, 0) * ss_s_k) + Math.Floor(aoE * yzahl(j) / 10000)
 
@@ -402,8 +403,8 @@ Partial Public Class Form1
             Else
                 c6 = zve_RR * ss_g_p
                 c7 = zve_RR * ss_s_p
-                k6 = (zve_RR - Kinderfreibetrag * kiwahl) * ss_g_k
-                k7 = (zve_RR - 2 * Kinderfreibetrag) * ss_s_k
+                k6 = Math.Max(zve_RR - Kinderfreibetrag * kiwahl, 0) * ss_g_k
+                k7 = Math.Max(zve_RR - 2 * Kinderfreibetrag, 0) * ss_s_k
             End If
 
             ' When the allowance exceeds the income, only aoE less the shortfall is taxed, and
@@ -423,7 +424,7 @@ Partial Public Class Form1
             If RadioButton2.Checked And j > 5 Then
 
                 If kig_rest <= 0 Then
-                    k6 = Math.Max((res1 * m), ((aoE + kig_rest) * yzahl(j)) / 10000)
+                    k6 = Math.Max(k6, ((aoE + kig_rest) * yzahl(j)) / 10000)
                 End If
                 If kis_rest <= 0 Then
                     k7 = Math.Max((res2 * m), ((aoE + kis_rest) * yzahl(j)) / 10000)

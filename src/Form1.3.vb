@@ -28,10 +28,10 @@ Partial Public Class Form1
             kigeld = kgtarif(4) * (zkf - 3)
             zkf = 3
         End If
-        For i = 1 To zkf
+        For i = 1 To Math.Floor(zkf)
             kigeld = kigeld + kgtarif(i)
         Next
-        If zkf <> CInt(zkf) Then kigeld = kigeld - kgtarif(zkf - 1) * 1 / 2
+        If zkf <> CInt(zkf) Then kigeld = kigeld + kgtarif(Math.Floor(zkf) + 1) * 1 / 2
         kigeld = Math.Floor(kigeld)
     End Sub
 

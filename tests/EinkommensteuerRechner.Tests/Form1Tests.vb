@@ -80,6 +80,14 @@ Public Class Form1Tests
             f.Button3.PerformClick()
             Assert.Equal(14170.0, Wert(f.TextBox_c6))
             Assert.Equal(9335.0, Wert(f.TextBox_c7))
+            ' Freibeträge über zve und Progressionseinkommen, 56 %: KiSt-Basis 0,56 × ESt(150000 − 5008).
+            f.e_zve.Text = "1000"
+            f.e_prog_zve.Text = "1000"
+            f.e_aoE.Text = "150000"
+            f.e_zkf.SelectedItem = "2,0"
+            f.RadioButton2.Checked = True
+            f.Button3.PerformClick()
+            Assert.Equal(2656.08, Wert(f.TextBox_k6), 2)
         End Using
     End Sub
 
@@ -120,6 +128,9 @@ Public Class Form1Tests
             Assert.Equal("0", f.e_prog_zve.Text)
             Assert.Equal("0", f.e_aoE.Text)
             Assert.Equal(0.0, Wert(f.TextBox_gst))
+            f.e_zve.Text = "abc"
+            f.Button3.PerformClick()
+            Assert.Equal("0", f.e_zve.Text)
         End Using
     End Sub
 
