@@ -1,8 +1,6 @@
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Private storedObject As Object
-
     Private Sub SteuertippsToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles SteuertippsToolStripMenuItem.Click
         ' Process.Start opens this URL in the default browser only because .NET Framework uses
         ' shell execution by default.
