@@ -58,7 +58,6 @@ Partial Public Class Form1
             e_zve.Text = "0"
         End If
         zve = CDbl(e_zve.Text)
-        zveret = zve
         If Not IsNumeric(zve) Then
             zve = 0
         End If
@@ -70,7 +69,7 @@ Partial Public Class Form1
             prog_zve = 0
         End If
         If Not IsNumeric(e_aoE.Text) Then
-            e_aoE.Text = 0
+            e_aoE.Text = "0"
         End If
         aoE = CDbl(e_aoE.Text)
         If Not IsNumeric(aoE) Then
@@ -143,17 +142,17 @@ Partial Public Class Form1
 
         Kinderfreibetrag = 0
         If j < 3 Then
-            Kinderfreibetrag = i * 0.5 * 3456
+            Kinderfreibetrag = zkf * 3456
         Else
-            Kinderfreibetrag = i * 0.5 * 2904
+            Kinderfreibetrag = zkf * 2904
         End If
         ' Later year groups override the allowance set above. Index 2 with j of 3 or more and jret
         ' of 8 or less gives 2904.
         If jret > 8 Then
-            Kinderfreibetrag = i * 0.5 * 3012
+            Kinderfreibetrag = zkf * 3012
         End If
         If jret > 9 Then
-            Kinderfreibetrag = i * 0.5 * 3504
+            Kinderfreibetrag = zkf * 3504
         End If
 
         ' Initialisierungs-Block
@@ -182,8 +181,8 @@ Partial Public Class Form1
         zve_RR = zve
 
         ' restbetraege berechnen
-        kig_rest = Math.Min(0.0001, CDbl((zve + prog_zve) - Kinderfreibetrag * kiwahl))
-        kis_rest = Math.Min(0.0001, CDbl((zve + prog_zve) - 2 * Kinderfreibetrag))
+        kig_rest = Math.Min(0.0001, (zve + prog_zve) - Kinderfreibetrag * kiwahl)
+        kis_rest = Math.Min(0.0001, (zve + prog_zve) - 2 * Kinderfreibetrag)
 
         ' 1. Durchgang grundlegendes Einkommen
         ' zwischenspeichern

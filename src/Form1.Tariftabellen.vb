@@ -5,7 +5,7 @@ Partial Public Class Form1
     ' tarifrechnung und rechnen.
     Private j, jret, i, kiwahl As Integer
     Private waehr As String
-    Private zve, zveret, prog_zve, aoE, gew_zve, brutto_zve, brutto, euro, proz, zkf, Kinderfreibetrag As Double
+    Private zve, prog_zve, aoE, gew_zve, brutto_zve, brutto, euro, proz, zkf, Kinderfreibetrag As Double
     Private a, m, c6, c7, c_g, c_s, k6, k7, k_g, k_s, e6, e7 As Double
     Private ss_g, ss_s, ss_g_p, ss_s_p, ss_g_k, ss_s_k, kig_rest, kis_rest, zve_RR, zve_r, res1, res2 As Double
     Private solbas, kigeld, gst, gsol, gki, spst, spsol, spki, gstw, spstw As Double
