@@ -426,7 +426,7 @@ Partial Public Class Form1
                     k6 = Math.Max(k6, ((aoE + kig_rest) * yzahl(j)) / 10000)
                 End If
                 If kis_rest <= 0 Then
-                    k7 = Math.Max((res2 * m), ((aoE + kis_rest) * yzahl(j)) / 10000)
+                    k7 = Math.Max(k7, ((aoE + kis_rest) * yzahl(j)) / 10000)
                 End If
 
             End If
