@@ -1,4 +1,4 @@
-' Runs each job through the shown Form1: set the inputs, press the buttons, read the result boxes.
+' Each test works the shown Form1 as a user would: set the inputs, press the buttons, read the result boxes.
 Public Class Form1Tests
 
     ' Form1 as My.Forms creates it, shown so that Form1_Load runs.
